@@ -1,0 +1,4 @@
+Partial Public Class DriveSightMain
+    Inherits System.Windows.Forms.Form
+
+End Class
