@@ -11,8 +11,6 @@ Partial Public Class DriveSightMain
 
 #Region "Hold for Current Design"
 
-    Friend WithEvents cntTotalFiles As System.Windows.Forms.TextBox
-    Friend WithEvents sizTotalFiles As System.Windows.Forms.TextBox
     Friend WithEvents avgFileSize As System.Windows.Forms.TextBox
     Friend WithEvents maxFileSize As System.Windows.Forms.TextBox
     Friend WithEvents TotalFolderDepth As System.Windows.Forms.TextBox

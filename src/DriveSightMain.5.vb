@@ -93,7 +93,7 @@ Partial Public Class DriveSightMain
 
         'Trim the directory to a maximum of 85 characters
         If Len(tmpCurrentWorkingDirectory) > 85 Then
-            tmpCurrentWorkingDirectory = Left(tmpCurrentWorkingDirectory, 85) & " ..."
+            tmpCurrentWorkingDirectory = Strings.Left(tmpCurrentWorkingDirectory, 85) & " ..."
         End If
 
         'Get information about the total maximum folder depth and the maximum number of files in a single folder
@@ -144,7 +144,7 @@ Partial Public Class DriveSightMain
 
                 Dim tmpChar As String
                 tmpChar = Mid(tmpCurrentDirectory, charIndex, 1)
-                If tmpChar = "\" Then
+                If tmpChar = "\" Or tmpChar = "/" Then
                     depth = depth + 1
                 End If
             Next

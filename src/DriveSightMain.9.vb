@@ -422,7 +422,7 @@ Partial Public Class DriveSightMain
         Dim strThisVersion As String = System.Windows.Forms.Application.ProductVersion
         strThisVersion = "DriveSight v " & strThisVersion
         lbl_Version.Text = strThisVersion
-        txt_AboutTSI.Text = "Contoso Consulting, Inc. (CCI) is a corporation with offices in the Washington, D.C. and Seattle, WA metro areas providing custom innovative SharePoint solutions to corporations, military commands and government agencies across the United States." & vbNewLine & vbNewLine _
+        txt_AboutTELDEVIA.Text = "Contoso Consulting, Inc. (CCI) is a corporation with offices in the Washington, D.C. and Seattle, WA metro areas providing custom innovative SharePoint solutions to corporations, military commands and government agencies across the United States." & vbNewLine & vbNewLine _
             & "Founded by senior engineers from Microsoft and Raytheon, our consultants have designed and deployed some of the largest, most complex SharePoint systems currently in operation anywhere in the world." & vbNewLine & vbNewLine _
             & "We take great pride in our ability to rapidly create tailored collaboration solutions that significantly set the standard in terms of functionality, reliability, availability and manageability. Our services and products include:"
         txt_AboutDriveSight.Text = "DriveSight is a freeware tool designed by Contoso Consulting to assist the SharePoint community in analyzing file shares which may be uploaded into, or indexed by, SharePoint." & vbNewLine & vbNewLine _
