@@ -41,4 +41,110 @@ Public Class JobTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub CancelStopsARunningAnalysis()
+        Dim root As String = NewFolder()
+        For index As Integer = 1 To 1500
+            WriteFile(root, Path.Combine("f" & (index Mod 30), index & ".txt"), 1)
+        Next
+        Using form As DriveSightMain = StartFresh()
+            TypeAndEnter(form.txt_EnterDriveOrFolder, root)
+            Dim captionWhileRunning As String = ""
+            Using canceller As New Timer With {.Interval = 20}
+                AddHandler canceller.Tick, Sub()
+                                               If IsCurrentlyScanning AndAlso Not IsInitializing AndAlso captionWhileRunning = "" Then
+                                                   captionWhileRunning = form.Btn_Analyze.Text
+                                                   Click(form.Btn_Analyze)
+                                               End If
+                                           End Sub
+                canceller.Start()
+                Click(form.Btn_Analyze)
+            End Using
+
+            Assert.Equal("Cancel", captionWhileRunning)
+            Assert.True(WasCancelled)
+            Assert.InRange(cntTotalFiles, 0, 1499)
+            Assert.Equal("Analyze Now", form.Btn_Analyze.Text)
+            Assert.False(IsCurrentlyScanning)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ConfigureEditsTheListsAndKeepsThemAcrossAStart()
+        Using form As DriveSightMain = StartFresh(), boxes As New MessageBoxAnswerer
+            Click(form.btn_Configure_New)
+            Assert.True(form.pnl_Configure.Visible)
+
+            TypeAndEnter(form.txt_AddBlockedFile, "*.abc")
+            Assert.Contains(".abc", form.lst_BlockedFileTypes.Items.Cast(Of String)())
+            Assert.Equal("* Custom configuration selected", form.lbl_DefaultConfigNotice.Text)
+
+            TypeAndEnter(form.txt_AddFullyIndexableFile, "*.toolong")
+            TypeAndEnter(form.txt_AddPartiallyIndexableFile, "exe")
+            Click(form.Btn_RemoveFullyIndexableFile)
+            Assert.Equal(3, boxes.Texts.Count)
+            Assert.StartsWith("Invalid File Extension.", boxes.Texts(0))
+            Assert.StartsWith("File extension already listed", boxes.Texts(1))
+            Assert.StartsWith("Please select a file extension to remove.", boxes.Texts(2))
+
+            form.lst_PartiallyIndexableFileTypes.SelectedIndex = 0
+            Click(form.btn_RemovePartiallyIndexableFile)
+            Assert.DoesNotContain(".mht", form.lst_PartiallyIndexableFileTypes.Items.Cast(Of String)())
+            form.Close()
+        End Using
+
+        Using form As DriveSightMain = StartMain()
+            Assert.Contains(".abc", form.lst_BlockedFileTypes.Items.Cast(Of String)())
+            Assert.Equal(3, form.lst_PartiallyIndexableFileTypes.Items.Count)
+            Assert.Equal("* Custom configuration selected", form.lbl_DefaultConfigNotice.Text)
+
+            Click(form.btn_RestoreDefaultConfig)
+            Assert.Equal("Default configuration selected", form.lbl_DefaultConfigNotice.Text)
+            Assert.Equal(4, form.lst_PartiallyIndexableFileTypes.Items.Count)
+            form.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheScreensSwitchAndTheReportsScreenCreatesItsFolder()
+        Dim here As String = Environment.CurrentDirectory
+        Environment.CurrentDirectory = NewFolder()
+        Try
+            Using form As DriveSightMain = StartFresh()
+                Click(form.btn_Reporting_New)
+                Assert.True(form.pnl_Reports.Visible)
+                Assert.False(form.pnl_Analyze.Visible)
+                Assert.True(Directory.Exists("Reports"))
+
+                Click(form.btn_About_New)
+                Assert.True(form.pnl_About.Visible)
+                Assert.StartsWith("DriveSight v ", form.lbl_Version.Text)
+                Assert.StartsWith("DriveSight is a freeware tool", form.txt_AboutDriveSight.Text)
+
+                Click(form.btn_Analysis_New)
+                Assert.True(form.pnl_Analyze.Visible)
+                Assert.Equal("Analysis", CurrentScreen)
+            End Using
+        Finally
+            Environment.CurrentDirectory = here
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TheCapacityPlanEstimatesFromTheLastAnalysis()
+        Using form As DriveSightMain = StartFresh()
+            TypeAndEnter(form.txt_EnterDriveOrFolder, MakeTree())
+            Click(form.Btn_Analyze)
+            TypeAndEnter(form.txt_EnterDriveOrFolder, "$trilogy$")
+            Using plan As CapacityPlan = OpenForm(Of CapacityPlan)()
+                Assert.Equal("4.53 KB", plan.txt_IndexSize.Text)
+                Assert.Equal("12.90 KB", plan.txt_RecommendedDiskSpace.Text)
+                Assert.Equal("18.10 KB", plan.txt_EstimatedSearchDBSize.Text)
+                Assert.Equal("0h 0m 0s", plan.txt_EstimatedTimeFullCrawl.Text)
+                Click(plan.btn_OK)
+                Assert.False(plan.Visible)
+            End Using
+        End Using
+    End Sub
+
 End Class
