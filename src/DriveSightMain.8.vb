@@ -324,7 +324,7 @@ Partial Public Class DriveSightMain
 				' has it at 3 of 3, while "C:\Data" has it at 3 of 7.
 				WhackIt = InStr(SelectedRootDir, Target)
 				lenSelectedRootDir = Len(SelectedRootDir)
-				If WhackIt <> lenSelectedRootDir And strIsDriveOrFolder = "" Then
+				If WhackIt <> lenSelectedRootDir Then
 					strIsDriveOrFolder = "Folder"
 				Else
 					strIsDriveOrFolder = "Drive"

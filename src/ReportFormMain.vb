@@ -438,7 +438,7 @@ Public Class ReportFormMain
             strReportCode = Microsoft.VisualBasic.Mid(NetShareReportNameDir, pos)
         Else
             If strIsDriveOrFolder = "Folder" Then
-                pos = InStrRev(SelectedRootDir, DirChar, -1, CompareMethod.Binary) + 1
+                pos = Math.Max(InStrRev(SelectedRootDir, DirChar, -1, CompareMethod.Binary), InStrRev(SelectedRootDir, "/", -1, CompareMethod.Binary)) + 1
                 strReportCode = Microsoft.VisualBasic.Mid(SelectedRootDir, pos)
             End If
             If strIsDriveOrFolder = "Drive" Then
@@ -466,7 +466,7 @@ Public Class ReportFormMain
         ' all 65000 names exist, nothing is written.
         For lngCnt = 1 To 65000
 
-            strNewFileName = strAppPath & "\DriveSight_" & strDateString & "_" & strReportCode & "_" & lngCnt & ".doc"
+            strNewFileName = IO.Path.Combine(strAppPath, "DriveSight_" & strDateString & "_" & strReportCode & "_" & lngCnt & ".doc")
             If Not System.IO.File.Exists(strNewFileName) Then
                 ' StreamWriter with only a path writes UTF-8 without a byte order mark, so
                 ' characters outside ASCII become multi-byte sequences in the file.
@@ -704,7 +704,7 @@ Public Class ReportFormMain
                 Temp = Microsoft.VisualBasic.Left(MyStr, 120)
             End If
         Else
-            If InStr(SelectedRootDir, "\") > 0 Then
+            If InStr(SelectedRootDir, "\") > 0 Or InStr(SelectedRootDir, "/") > 0 Then
                 ' Local scans show the machine's host name in parentheses before the path. A
                 ' mapped share path is shown without it.
                 MyStr = "(" & System.Net.Dns.GetHostName() & ")"

@@ -64,6 +64,17 @@ Friend Module FormDriver
         Return root
     End Function
 
+    ''' <summary>Runs body in a new, empty working folder, where the program keeps Reports under Mono.</summary>
+    Sub InNewWorkingFolder(ByVal body As Action)
+        Dim here As String = Environment.CurrentDirectory
+        Environment.CurrentDirectory = NewFolder()
+        Try
+            body()
+        Finally
+            Environment.CurrentDirectory = here
+        End Try
+    End Sub
+
     Function OpenForm(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T)().FirstOrDefault()
     End Function

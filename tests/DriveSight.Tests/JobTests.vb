@@ -107,27 +107,24 @@ Public Class JobTests
 
     <Fact>
     Public Sub TheScreensSwitchAndTheReportsScreenCreatesItsFolder()
-        Dim here As String = Environment.CurrentDirectory
-        Environment.CurrentDirectory = NewFolder()
-        Try
-            Using form As DriveSightMain = StartFresh()
-                Click(form.btn_Reporting_New)
-                Assert.True(form.pnl_Reports.Visible)
-                Assert.False(form.pnl_Analyze.Visible)
-                Assert.True(Directory.Exists("Reports"))
+        InNewWorkingFolder(
+            Sub()
+                Using form As DriveSightMain = StartFresh()
+                    Click(form.btn_Reporting_New)
+                    Assert.True(form.pnl_Reports.Visible)
+                    Assert.False(form.pnl_Analyze.Visible)
+                    Assert.True(Directory.Exists("Reports"))
 
-                Click(form.btn_About_New)
-                Assert.True(form.pnl_About.Visible)
-                Assert.StartsWith("DriveSight v ", form.lbl_Version.Text)
-                Assert.StartsWith("DriveSight is a freeware tool", form.txt_AboutDriveSight.Text)
+                    Click(form.btn_About_New)
+                    Assert.True(form.pnl_About.Visible)
+                    Assert.StartsWith("DriveSight v ", form.lbl_Version.Text)
+                    Assert.StartsWith("DriveSight is a freeware tool", form.txt_AboutDriveSight.Text)
 
-                Click(form.btn_Analysis_New)
-                Assert.True(form.pnl_Analyze.Visible)
-                Assert.Equal("Analysis", CurrentScreen)
-            End Using
-        Finally
-            Environment.CurrentDirectory = here
-        End Try
+                    Click(form.btn_Analysis_New)
+                    Assert.True(form.pnl_Analyze.Visible)
+                    Assert.Equal("Analysis", CurrentScreen)
+                End Using
+            End Sub)
     End Sub
 
     <Fact>
@@ -145,6 +142,29 @@ Public Class JobTests
                 Assert.False(plan.Visible)
             End Using
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub CreateReportWritesTheFilledTemplateWithFourCharts()
+        Dim root As String = Path.Combine(MakeTree(), "Dept")
+        WriteFile(root, "budget.xls", 2048)
+        InNewWorkingFolder(
+            Sub()
+                Using form As DriveSightMain = StartFresh()
+                    TypeAndEnter(form.txt_EnterDriveOrFolder, root)
+                    Click(form.Btn_Analyze)
+                    Click(form.btn_Report)
+                    Click(form.btn_Report2)
+                End Using
+                Dim stem As String = Path.Combine("Reports", "DriveSight_" & Today.ToString("yyyyMMdd") & "_Dept_")
+                Assert.True(File.Exists(stem & "2.doc"))
+                Dim report As String = File.ReadAllText(stem & "1.doc")
+                Assert.DoesNotContain("[$", report)
+                Assert.Contains(root.Replace("\", "\\"), report)
+                Assert.Contains("2.00 KB", report)
+                Dim pictures = Text.RegularExpressions.Regex.Matches(report, "blipuid ([0-9a-f]+)\}([0-9a-f]{4})")
+                Assert.Equal({"1ffd8", "2ffd8", "3ffd8", "4ffd8"}, pictures.Cast(Of Text.RegularExpressions.Match)().Select(Function(m) CInt("&H" & m.Groups(1).Value) & m.Groups(2).Value))
+            End Sub)
     End Sub
 
 End Class

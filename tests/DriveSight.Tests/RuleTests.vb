@@ -97,4 +97,32 @@ Public Class RuleTests
         Assert.Equal({"19.53 KB", "17.58 KB", "97.66 KB"}, estimates)
     End Sub
 
+    <Fact>
+    Public Sub TheReportIsNamedAfterTheFolderOrTheShare()
+        InNewWorkingFolder(
+            Sub()
+                strIsDriveOrFolder = "Folder"
+                For Each source As String() In {({"/srv/Browsed", ""}), ({"C:\Data\Typed", ""}), ({"D:", "\\server\share\Dept"})}
+                    SelectedRootDir = source(0)
+                    NetShareReportNameDir = source(1)
+                    UsingMappedDriveForReport = source(1) <> ""
+                    Using report As New ReportFormMain
+                        report.Show()
+                    End Using
+                Next
+                UsingMappedDriveForReport = False
+                Dim names = Directory.GetFiles("Reports").Select(Function(name) Path.GetFileName(name).Split("_"c)(2))
+                Assert.Equal({"Browsed", "Dept", "Typed"}, names.OrderBy(Function(name) name).ToArray())
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ASecondTypedFolderIsStillAFolder()
+        Using form As DriveSightMain = StartFresh()
+            TypeAndEnter(form.txt_EnterDriveOrFolder, NewFolder())
+            TypeAndEnter(form.txt_EnterDriveOrFolder, NewFolder())
+            Assert.Equal("Folder", strIsDriveOrFolder)
+        End Using
+    End Sub
+
 End Class
