@@ -167,4 +167,63 @@ Public Class JobTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub ANetworkShareIsMappedAnalysedAndReleased()
+        Dim shares As String = NewFolder()
+        WriteFile(shares, Path.Combine("server", "share", "Dept", "a", "plan.doc"), 2048)
+        WriteFile(shares, Path.Combine("server", "share", "Dept", "run.exe"), 1024)
+        Environment.SetEnvironmentVariable("DRIVESIGHT_SHARES", shares)
+        InNewWorkingFolder(
+            Sub()
+                Using form As DriveSightMain = StartFresh(), boxes As New MessageBoxAnswerer(DialogResult.Yes)
+                    TypeAndEnter(form.txt_EnterDriveOrFolder, "\\server\share\Dept")
+                    Assert.StartsWith("You have selected a network share.", boxes.Texts.Single())
+                    Assert.Equal("2", form.txt_cntTotalFiles.Text)
+                    Assert.Equal("3.00 KB", form.txt_sizTotalFiles.Text)
+                    Assert.Equal("1", form.txt_cntBlockedFiles.Text)
+                    Assert.Equal("\\server\share\Dept", NetShareReportNameDir)
+                    Assert.Empty(Directory.GetFileSystemEntries("."))
+                    Assert.False(IsUsingMappedDrive)
+
+                    TypeAndEnter(form.txt_EnterDriveOrFolder, "\\server/share")
+                    Assert.StartsWith("Network Path Invalid.", boxes.Texts(1))
+                End Using
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheDrillDownLabelsOpenTheRecordedFolders()
+        Dim root As String = MakeTree()
+        WriteFile(root, Path.Combine("a", "extra.txt"), 1)
+        Dim recorder As String = Path.Combine(NewFolder(), "explorer.exe")
+        File.WriteAllText(recorder, "#!/bin/sh" & vbLf & "echo ""$1"" >> ""$0.log""" & vbLf)
+        Process.Start("chmod", "+x " & recorder).WaitForExit()
+        Dim searchPath As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", Path.GetDirectoryName(recorder) & ":" & searchPath)
+        Try
+            Using form As DriveSightMain = StartFresh(), boxes As New MessageBoxAnswerer
+                pathMaximumFileSize = "" : pathMaximumFolderDepth = "" : pathMaximumFilesPerFolder = ""
+                For Each label As Label In {form.Label5, form.Label11, form.Label12}
+                    Click(label)
+                Next
+                Assert.Equal({"Maximum File Size", "Maximum Folder Depth", "Maximum Files per Folder"}, boxes.Texts.Select(Function(text) text.Substring(0, text.IndexOf(" equals"))))
+
+                TypeAndEnter(form.txt_EnterDriveOrFolder, root)
+                Click(form.Btn_Analyze)
+                Dim opened As New List(Of String)
+                For Each label As Label In {form.Label5, form.Label11, form.Label12}
+                    Click(label)
+                    For wait As Integer = 1 To 100
+                        If File.Exists(recorder & ".log") AndAlso File.ReadAllLines(recorder & ".log").Length > opened.Count Then Exit For
+                        Threading.Thread.Sleep(50)
+                    Next
+                    opened.Add(File.ReadAllLines(recorder & ".log").Last())
+                Next
+                Assert.Equal({root, Path.Combine(root, "a", "b", "c"), Path.Combine(root, "a")}, opened)
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("PATH", searchPath)
+        End Try
+    End Sub
+
 End Class
