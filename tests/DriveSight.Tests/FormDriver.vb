@@ -31,9 +31,14 @@ Friend Module FormDriver
         Return form
     End Function
 
-    ''' <summary>A main window on the default configuration, as at a first start.</summary>
+    ''' <summary>A main window as at a first start: no settings saved yet, so the lists are the defaults.</summary>
     Function StartFresh() As DriveSightMain
-        Global.DriveSight.My.MySettings.Default.Reset()
+        For Each company As String In Directory.GetDirectories(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData))
+            For Each saved As String In Directory.GetDirectories(company, "DriveSight.Tests*")
+                Directory.Delete(saved, True)
+            Next
+        Next
+        Global.DriveSight.My.MySettings.Default.Reload()
         Return StartMain()
     End Function
 

@@ -93,6 +93,7 @@ Public Class JobTests
             form.Close()
         End Using
 
+        Global.DriveSight.My.MySettings.Default.Reload()
         Using form As DriveSightMain = StartMain()
             Assert.Contains(".abc", form.lst_BlockedFileTypes.Items.Cast(Of String)())
             Assert.Equal(3, form.lst_PartiallyIndexableFileTypes.Items.Count)
@@ -117,7 +118,7 @@ Public Class JobTests
 
                     Click(form.btn_About_New)
                     Assert.True(form.pnl_About.Visible)
-                    Assert.StartsWith("DriveSight v ", form.lbl_Version.Text)
+                    Assert.Equal("DriveSight v 1.0.0", form.lbl_Version.Text)
                     Assert.StartsWith("DriveSight is a freeware tool", form.txt_AboutDriveSight.Text)
 
                     Click(form.btn_Analysis_New)
