@@ -289,7 +289,7 @@ L0:
         txt_cntTotalFiles.Text = cntTotalFiles
         txt_sizTotalFiles.Text = SetBytes(sizTotalFiles)
 
-        ' With no files scanned this divides 0 by 0; the check below fills in a blank result.
+        ' With no files scanned this divides 0 by 0, which SetBytes shows as 0 Bytes.
         txt_AverageFileSize.Text = SetBytes(sizTotalFiles / cntTotalFiles)
         If txt_AverageFileSize.Text = "" Then txt_AverageFileSize.Text = "0 Bytes"
 

@@ -358,12 +358,14 @@ Partial Public Class DriveSightMain
 		' sets the cancel flags, resets the controls and releases any mapped drive.
 		If Btn_Analyze.Text = "Cancel" Then
 			
-			' The extra prompt appears only while CountFiles is still running. Answering No still
-			' sets CancelRequest below.
+			' The extra prompt appears only while CountFiles is still running. Answering No leaves
+			' the analysis running.
 			If IsInitializing Then
 				Dim UserWantsToCancelInit As MsgBoxResult = MsgBox("Is initialization taking a long time?" & ControlChars.NewLine & ControlChars.NewLine & "This can happen when the drive has gone to sleep, or when the drive is located across the WAN.  DriveSight works best under high-speed LAN conditions, so if this is a remote drive you may want to cancel and perform the analysis locally instead." & ControlChars.NewLine & ControlChars.NewLine & "CANCEL this analysis?", MsgBoxStyle.YesNo, "DriveSight for SharePoint")
 				If UserWantsToCancelInit = MsgBoxResult.Yes Then
 					UserCancelledInitialization = True
+				Else
+					Exit Sub
 				End If
 			End If
 			
@@ -569,6 +571,7 @@ Partial Public Class DriveSightMain
 		' txt_ElapsedTime was last set by a Timer1 tick, and Timer1 is already off, so the total
 		' reflects the last tick rather than this moment.
 		txt_WorkingDirectoryStatus.Text = "Analysis Complete:  Peak Rate = " & CStr(cntMAXScannedSinceLastCheck) & " files/sec       Total Elapsed Time:  " & txt_ElapsedTime.Text
+		If WasCancelled Then txt_WorkingDirectoryStatus.Text = "Analysis Cancelled."
 		
 		If IsUsingMappedDrive Then
 			txt_WorkingDirectoryStatus.Text = "Releasing mapped network drive - Please Stand By..."

@@ -261,6 +261,7 @@ Partial Public Class DriveSightMain
         Select Case selectedScreen
             Case "btn_Home"
                 CurrentScreen = "Analysis"
+                Me.AutoScroll = True
                 ResizeBanners()
                 pnl_Analyze.Visible = True
                 btn_Analysis_New.Image = My.Resources.DS_Button_Analysis_Lit
@@ -270,7 +271,6 @@ Partial Public Class DriveSightMain
                 pnl_About.Visible = False
                 pnl_Configure.Visible = False
                 pnl_Reports.Visible = False
-                Me.AutoScroll = True
                 Me.Focus()
             Case "btn_Reporting"
                 CurrentScreen = "Reporting"
@@ -431,6 +431,8 @@ Partial Public Class DriveSightMain
     End Sub
 
     Public Sub ListReports()
+        ' A program folder where Reports can't be made leaves the listing empty.
+        On Error Resume Next
         Dim ReportsDir As String
         Dim chrDirThisDir As String = "\"
         Dim FullDriveSightExePath As String = System.Windows.Forms.Application.ExecutablePath

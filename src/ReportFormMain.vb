@@ -471,6 +471,10 @@ Public Class ReportFormMain
                 ' StreamWriter with only a path writes UTF-8 without a byte order mark, so
                 ' characters outside ASCII become multi-byte sequences in the file.
                 Dim FS As New System.IO.StreamWriter(strNewFileName)
+                If FS Is Nothing Then
+                    MsgBox("The report could not be written to " & strAppPath & "." & ControlChars.NewLine & ControlChars.NewLine & Err.Description, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "DriveSight for SharePoint")
+                    Exit Sub
+                End If
                 FS.Write(ReportString)
                 FS.Close()
 
@@ -631,12 +635,16 @@ Public Class ReportFormMain
         strNewStringPtOne = ""
         strNewStringPtTwo = ""
 
+        b_1.Dispose()
         b_1 = Nothing
         imgBase64_1 = ""
+        b_2.Dispose()
         b_2 = Nothing
         imgBase64_2 = ""
+        b_3.Dispose()
         b_3 = Nothing
         imgBase64_3 = ""
+        b_4.Dispose()
         b_4 = Nothing
         imgBase64_4 = ""
 
@@ -659,6 +667,7 @@ Public Class ReportFormMain
         ReDim MyResponseBinary(ImageMemoryStream.Length - 1)
         ImageMemoryStream.Seek(0, IO.SeekOrigin.Begin)
         ImageMemoryStream.Read(MyResponseBinary, 0, CInt(ImageMemoryStream.Length))
+        ImageMemoryStream.Dispose()
         MyImageAsString = Convert.ToBase64String(MyResponseBinary)
         ' Decoding the Base64 text returns exactly the bytes that were encoded, so MyByteArray
         ' holds the JPEG bytes.
@@ -697,10 +706,10 @@ Public Class ReportFormMain
         If UsingMappedDriveForReport Then
             If InStr(NetShareReportNameDir, "\") > 0 Then
                 MyStr = NetShareReportNameDir
-                ' In RTF a backslash starts a control word, so each backslash in the path is
-                ' doubled to appear literally. The 120 character cap is applied after doubling, so
-                ' "C:\Data" counts as the 8 characters of "C:\\Data".
-                MyStr = Replace(NetShareReportNameDir, "\", "\\")
+                ' In RTF a backslash starts a control word and braces open and close groups, so
+                ' each is escaped with a backslash to appear literally. The 120 character cap is
+                ' applied after escaping, so "C:\Data" counts as the 8 characters of "C:\\Data".
+                MyStr = Replace(Replace(Replace(NetShareReportNameDir, "\", "\\"), "{", "\{"), "}", "\}")
                 Temp = Microsoft.VisualBasic.Left(MyStr, 120)
             End If
         Else
@@ -708,10 +717,13 @@ Public Class ReportFormMain
                 ' Local scans show the machine's host name in parentheses before the path. A
                 ' mapped share path is shown without it.
                 MyStr = "(" & System.Net.Dns.GetHostName() & ")"
-                MyStr &= "  -  " & Replace(SelectedRootDir, "\", "\\")
+                MyStr &= "  -  " & Replace(Replace(Replace(SelectedRootDir, "\", "\\"), "{", "\{"), "}", "\}")
                 Temp = Microsoft.VisualBasic.Left(MyStr, 120)
             End If
         End If
+        ' A cap that falls inside an escape leaves an odd run of backslashes at the end; the last
+        ' one is dropped so it can't join the text that follows.
+        If (Len(Temp) - Len(Temp.TrimEnd("\"c))) Mod 2 = 1 Then Temp = Microsoft.VisualBasic.Left(Temp, Len(Temp) - 1)
         ' =========================================
         ' Add "Cancelled" if WasCancelled is true
         If WasCancelled Then

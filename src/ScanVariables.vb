@@ -90,10 +90,10 @@ Module ScanVariables
 
     ''' <summary>
     ''' Shows a byte count in the largest unit that keeps it at 1 or more, such as "512 Bytes",
-    ''' "1.50 KB" or "2.00 GB". 0/0 (NaN, an average over no files) gives "".
+    ''' "1.50 KB" or "2.00 GB". 0/0 (NaN, an average over no files) gives "0 Bytes".
     ''' </summary>
     Public Function SetBytes(ByVal Bytes As Double) As String
-        If Double.IsNaN(Bytes) Then Return ""
+        If Double.IsNaN(Bytes) Then Bytes = 0
         Dim units() As String = {"Bytes", "KB", "MB", "GB", "TB"}
         Dim unit As Integer = 0
         Do While Bytes >= 1024 And unit < units.Length - 1

@@ -65,7 +65,28 @@ Public Class JobTests
             Assert.True(WasCancelled)
             Assert.InRange(cntTotalFiles, 0, 1499)
             Assert.Equal("Analyze Now", form.Btn_Analyze.Text)
+            Assert.Equal("Analysis Cancelled.", form.txt_WorkingDirectoryStatus.Text)
             Assert.False(IsCurrentlyScanning)
+
+            ' Cancel while the files are still being counted, then answer No: the analysis goes on.
+            For index As Integer = 1 To 1500
+                Directory.CreateDirectory(Path.Combine(root, "f" & (index Mod 30), "g" & index))
+            Next
+            Dim asked As Boolean = False
+            Using canceller As New Timer With {.Interval = 20}, boxes As New MessageBoxAnswerer(DialogResult.No)
+                AddHandler canceller.Tick, Sub()
+                                               If IsInitializing AndAlso Not asked Then
+                                                   asked = True
+                                                   Click(form.Btn_Analyze)
+                                               End If
+                                           End Sub
+                canceller.Start()
+                Click(form.Btn_Analyze)
+                Assert.StartsWith("Is initialization taking a long time?", boxes.Texts.Single())
+            End Using
+            Assert.False(WasCancelled)
+            Assert.Equal(1500, cntTotalFiles)
+            Assert.StartsWith("Analysis Complete", form.txt_WorkingDirectoryStatus.Text)
         End Using
     End Sub
 
@@ -163,8 +184,21 @@ Public Class JobTests
                 Assert.DoesNotContain("[$", report)
                 Assert.Contains(root.Replace("\", "\\"), report)
                 Assert.Contains("2.00 KB", report)
+                Assert.DoesNotContain("\pard\intbl \cell", report)
                 Dim pictures = Text.RegularExpressions.Regex.Matches(report, "blipuid ([0-9a-f]+)\}([0-9a-f]{4})")
                 Assert.Equal({"1ffd8", "2ffd8", "3ffd8", "4ffd8"}, pictures.Cast(Of Text.RegularExpressions.Match)().Select(Function(m) CInt("&H" & m.Groups(1).Value) & m.Groups(2).Value))
+            End Sub)
+
+        ' Where the Reports folder can't be made, the user is told so.
+        InNewWorkingFolder(
+            Sub()
+                File.WriteAllText("Reports", "")
+                Using form As DriveSightMain = StartFresh(), boxes As New MessageBoxAnswerer
+                    TypeAndEnter(form.txt_EnterDriveOrFolder, root)
+                    Click(form.Btn_Analyze)
+                    Click(form.btn_Report)
+                    Assert.StartsWith("The report could not be written", boxes.Texts.Single())
+                End Using
             End Sub)
     End Sub
 
