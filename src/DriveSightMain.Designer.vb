@@ -71,4 +71,9 @@ Partial Class DriveSightMain
     Friend WithEvents txt_ElapsedTime As System.Windows.Forms.Label
     Friend WithEvents txt_WorkingDirectoryStatus As System.Windows.Forms.Label
     Friend WithEvents txt_MaxFilesPerFolder As System.Windows.Forms.Label
+    ''' <summary>
+    ''' This field is Public, unlike the Friend controls around it, so code outside this assembly
+    ''' can reach this dialog through the form.
+    ''' </summary>
+    Public WithEvents FolderBrowser As System.Windows.Forms.FolderBrowserDialog
 End Class

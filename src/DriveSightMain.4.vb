@@ -1,4 +1,0 @@
-Partial Public Class DriveSightMain
-    Inherits System.Windows.Forms.Form
-
-End Class
