@@ -26,7 +26,7 @@ Public Class CapacityPlan
         dblIndexRatio = 1
 
         'Before calculating index size we need to get the average file size for the drive
-        dblAvgFileSize = CDbl(sizTotalFiles) / CDbl(cntTotalFiles)
+        dblAvgFileSize = sizTotalFiles / cntTotalFiles
 
         'Now, if the average file size is greater than 1k (not super small)
         If dblAvgFileSize > 10000 Then
@@ -39,7 +39,7 @@ Public Class CapacityPlan
 
 
         'Calculate the estimated index size
-        dblIndexSize = CDbl(sizTotalFiles) * dblIndexRatio
+        dblIndexSize = sizTotalFiles * dblIndexRatio
         'Calculate the estimated disk space for the index
         dblDiskSpaceSize = dblIndexSize * 2.85
         'And estimate the SSP Search DB Size
@@ -48,7 +48,7 @@ Public Class CapacityPlan
         'First, we assume we can process 15FPS (files/sec), which is reasonable for a file share
         dblCrawlRate = 15
         'Full crawl rate
-        dblEstTimeFullCrawl = CDbl(cntTotalFiles) / dblCrawlRate
+        dblEstTimeFullCrawl = cntTotalFiles / dblCrawlRate
         ' Incremental is taken as 2% of the full crawl: 54,000 files at 15 FPS is 3600s full, 72s
         ' incremental.
         dblEstTimeIncrCrawl = dblEstTimeFullCrawl * 0.02

@@ -65,7 +65,7 @@ Partial Public Class DriveSightMain
 			' An action name that matches no case adds nothing and shows no message.
 			Select Case tmpAction
 				Case "AddBlockedFile"
-					lst_BlockedFileTypes.Items.Add((tmpExtension))
+					lst_BlockedFileTypes.Items.Add(tmpExtension)
 					' After each addition, the lists are compared with the defaults again, so the
 					' label and the restore button always follow the current contents.
 					If Not IsDefaultConfig() Then
@@ -78,7 +78,7 @@ Partial Public Class DriveSightMain
 						btn_RestoreDefaultConfig.Visible = False
 					End If
 				Case "AddFullyIndexableFile"
-					lst_FullyIndexableFileTypes.Items.Add((tmpExtension))
+					lst_FullyIndexableFileTypes.Items.Add(tmpExtension)
 					If Not IsDefaultConfig() Then
 						lbl_NonDefaultConfig.Visible = True
 						lbl_DefaultConfigNotice.Text = "* Custom configuration selected"
@@ -89,7 +89,7 @@ Partial Public Class DriveSightMain
 						btn_RestoreDefaultConfig.Visible = False
 					End If
 				Case "AddPartiallyIndexableFile"
-					lst_PartiallyIndexableFileTypes.Items.Add((tmpExtension))
+					lst_PartiallyIndexableFileTypes.Items.Add(tmpExtension)
 					If Not IsDefaultConfig() Then
 						lbl_NonDefaultConfig.Visible = True
 						lbl_DefaultConfigNotice.Text = "* Custom configuration selected"
@@ -439,7 +439,7 @@ Partial Public Class DriveSightMain
 						Cursor = System.Windows.Forms.Cursors.WaitCursor
 						Application.DoEvents()
 						
-						If MapDrive(DRIVELETTER, (UserSelectedRootDir)) Then
+						If MapDrive(DRIVELETTER, UserSelectedRootDir) Then
 							IsUsingMappedDrive = True
 							SelectedRootDir = DRIVELETTER
 							MappedDriveLetter = DRIVELETTER

@@ -51,7 +51,7 @@ Partial Public Class DriveSightMain
         End If
 
         fileCount = System.IO.Directory.GetFiles(rootDirectory).Length()
-        PreviousDirectoryScanned = rootDirectory.ToString
+        PreviousDirectoryScanned = rootDirectory
         ExamineDirectory(rootDirectory)
 
         Dim subDirectories() As String = System.IO.Directory.GetDirectories(rootDirectory)
@@ -71,7 +71,7 @@ Partial Public Class DriveSightMain
             ' The return value is the recursive file total; each folder's statistics are gathered
             ' by ExamineDirectory as a side effect.
             fileCount = ScanFiles(subDirectories(index)) + fileCount
-            currentDirectory = subDirectories(index).ToString
+            currentDirectory = subDirectories(index)
 
             If PreviousDirectoryScanned <> currentDirectory Then
                 PreviousDirectoryScanned = currentDirectory
@@ -223,7 +223,7 @@ L0:
         Const cntDaysInThreeMonths As Long = 91 'Number of Days in three months
 
         'Get General Information about the current file
-        Dim tmpCurrentExtension As String = LCase(tmpCurrentFileInfo.Extension.ToString)
+        Dim tmpCurrentExtension As String = LCase(tmpCurrentFileInfo.Extension)
         Dim tmpCurrentFileSize As Long = tmpCurrentFileInfo.Length()
         lastWriteTime = tmpCurrentFileInfo.LastWriteTime
 
