@@ -73,48 +73,48 @@ Public Class ReportFormMain
         myPane.Legend.FontSpec.Size = 20.0F
 
         ' Calculate the Indexable percentage
-        Dim FullyIndexPercent As Double = (sizFullyIndexableFiles + sizPartiallyIndexableFiles) / sizTotalFiles
+        Dim IndexablePercent As Double = (sizFullyIndexableFiles + sizPartiallyIndexableFiles) / sizTotalFiles
         ' The legend text carries the byte total, while the slice label shows the percentage.
-        Dim LabelFI As String = "Indexable ("
-        LabelFI = LabelFI & SetBytes((sizFullyIndexableFiles + sizPartiallyIndexableFiles)) & ")"
+        Dim LabelIndexable As String = "Indexable ("
+        LabelIndexable = LabelIndexable & SetBytes(sizFullyIndexableFiles + sizPartiallyIndexableFiles) & ")"
 
         ' Calculate the Not Indexable percentage
-        Dim AllowedPercent As Double = (sizNotBlockedNotIndexableFiles + sizBlockedFiles) / sizTotalFiles
+        Dim NotIndexablePercent As Double = (sizNotBlockedNotIndexableFiles + sizBlockedFiles) / sizTotalFiles
         ' Not Indexable covers both the not-blocked, not-indexable files and the blocked files.
         ' Together with the Indexable slice, these are the four size categories.
-        Dim LabelAL As String = "Not Indexable ("
-        LabelAL = LabelAL & SetBytes(sizNotBlockedNotIndexableFiles + sizBlockedFiles) & ")"
+        Dim LabelNotIndexable As String = "Not Indexable ("
+        LabelNotIndexable = LabelNotIndexable & SetBytes(sizNotBlockedNotIndexableFiles + sizBlockedFiles) & ")"
 
         ' Add a pie slice for each category
-        Dim segFullyIndexable As PieItem
+        Dim segIndexable As PieItem
 
         ' Each slice value is the category's share of the total size, from 0 to 1. Shares of
         ' 0.0009 or below (0.09%) get no slice. For example, 1 GB indexable out of 2000 GB gives
         ' 0.0005, so no Indexable slice is drawn.
-        If FullyIndexPercent > 0.0009 Then
+        If IndexablePercent > 0.0009 Then
             ' The arguments give the two gradient colours, the gradient angle in degrees and how
             ' far the slice is pulled out from the centre.
-            segFullyIndexable = myPane.AddPieSlice(FullyIndexPercent, Color.DarkBlue, Color.LightBlue, 45.0F, 0.1, LabelFI)
+            segIndexable = myPane.AddPieSlice(IndexablePercent, Color.DarkBlue, Color.LightBlue, 45.0F, 0.1, LabelIndexable)
             ' ZedGraph computes this percentage from the sum of the slices present, not from
             ' sizTotalFiles.
-            segFullyIndexable.LabelType = PieLabelType.Percent
+            segIndexable.LabelType = PieLabelType.Percent
             ' Labels may draw outside the chart rectangle, so large label fonts are not cut off at
             ' the pie edge.
-            segFullyIndexable.LabelDetail.IsClippedToChartRect = False
-            segFullyIndexable.LabelDetail.FontSpec.Size = 24.0F
-            segFullyIndexable.LabelDetail.FontSpec.Border.IsVisible = False
-            segFullyIndexable.LabelDetail.FontSpec.IsAntiAlias = True
+            segIndexable.LabelDetail.IsClippedToChartRect = False
+            segIndexable.LabelDetail.FontSpec.Size = 24.0F
+            segIndexable.LabelDetail.FontSpec.Border.IsVisible = False
+            segIndexable.LabelDetail.FontSpec.IsAntiAlias = True
         End If
 
-        Dim segAllowed As PieItem
+        Dim segNotIndexable As PieItem
 
-        If AllowedPercent > 0.0009 Then
-            segAllowed = myPane.AddPieSlice(AllowedPercent, Color.Silver, Color.WhiteSmoke, 45.0F, 0.1, LabelAL)
-            segAllowed.LabelType = PieLabelType.Percent
-            segAllowed.LabelDetail.IsClippedToChartRect = False
-            segAllowed.LabelDetail.FontSpec.Size = 24.0F
-            segAllowed.LabelDetail.FontSpec.Border.IsVisible = False
-            segAllowed.LabelDetail.FontSpec.IsAntiAlias = True
+        If NotIndexablePercent > 0.0009 Then
+            segNotIndexable = myPane.AddPieSlice(NotIndexablePercent, Color.Silver, Color.WhiteSmoke, 45.0F, 0.1, LabelNotIndexable)
+            segNotIndexable.LabelType = PieLabelType.Percent
+            segNotIndexable.LabelDetail.IsClippedToChartRect = False
+            segNotIndexable.LabelDetail.FontSpec.Size = 24.0F
+            segNotIndexable.LabelDetail.FontSpec.Border.IsVisible = False
+            segNotIndexable.LabelDetail.FontSpec.IsAntiAlias = True
         End If
 
         Dim myPieCurveList As CurveList = myPane.CurveList
@@ -200,42 +200,31 @@ Public Class ReportFormMain
         myPane.XAxis.Scale.Max = cntMax
 
         Dim list As New PointPairList()
-        Dim cnt As Double
 
-        cnt = 0
         Dim x As Double = AllOther
         ' A zero count becomes 0.1, so every category still has a point, drawn as an almost empty
         ' bar.
         If x = 0 Then x = 0.1
-        Dim xy As Double = cnt
-        list.Add(x, xy)
+        list.Add(x, 0)
 
-        cnt = 0
         x = AllExeSys
         If x = 0 Then x = 0.1
-        xy = cnt
-        list.Add(x, xy)
+        list.Add(x, 0)
 
-        cnt = 0
         x = AllMulti
         If x = 0 Then x = 0.1
-        xy = cnt
-        list.Add(x, xy)
+        list.Add(x, 0)
 
-        cnt = 0
         x = AllZIP
         If x = 0 Then x = 0.1
-        xy = cnt
-        list.Add(x, xy)
+        list.Add(x, 0)
 
-        cnt = 0
         x = AllDocs
         If x = 0 Then x = 0.1
-        xy = cnt
-        list.Add(x, xy)
+        list.Add(x, 0)
 
         ' Generate a dark blue bar without a legend entry
-        Dim BarPrimary As BarItem = myPane.AddBar("", list, Color.DarkBlue)
+        myPane.AddBar("", list, Color.DarkBlue)
 
         ' Calculate the Axis Scale Ranges
         zgc.AxisChange()
@@ -265,38 +254,38 @@ Public Class ReportFormMain
         myPane.Legend.FontSpec.Size = 20.0F
 
         ' Calculate the Not Blocked percentage
-        Dim FullyIndexPercent As Double = (sizFullyIndexableFiles + sizPartiallyIndexableFiles + sizNotBlockedNotIndexableFiles) / (sizTotalFiles)
+        Dim NotBlockedPercent As Double = (sizFullyIndexableFiles + sizPartiallyIndexableFiles + sizNotBlockedNotIndexableFiles) / sizTotalFiles
         ' Here every file that is not blocked counts as Not Blocked, whether it is indexable or
         ' not.
-        Dim LabelFI As String = "Not Blocked ("
-        LabelFI = LabelFI & SetBytes((sizFullyIndexableFiles + sizPartiallyIndexableFiles + sizNotBlockedNotIndexableFiles)) & ")"
+        Dim LabelNotBlocked As String = "Not Blocked ("
+        LabelNotBlocked = LabelNotBlocked & SetBytes(sizFullyIndexableFiles + sizPartiallyIndexableFiles + sizNotBlockedNotIndexableFiles) & ")"
 
         ' Calculate the Blocked percentage
         Dim BlockedPercent As Double = sizBlockedFiles / sizTotalFiles
-        Dim LabelAL As String = "Blocked ("
-        LabelAL = LabelAL & SetBytes(sizBlockedFiles) & ")"
+        Dim LabelBlocked As String = "Blocked ("
+        LabelBlocked = LabelBlocked & SetBytes(sizBlockedFiles) & ")"
 
         ' Add a pie slice for each category
-        Dim segFullyIndexable As PieItem
+        Dim segNotBlocked As PieItem
 
-        If FullyIndexPercent > 0.0009 Then
-            segFullyIndexable = myPane.AddPieSlice(FullyIndexPercent, Color.DarkBlue, Color.LightBlue, 45.0F, 0.1, LabelFI)
-            segFullyIndexable.LabelType = PieLabelType.Percent
-            segFullyIndexable.LabelDetail.IsClippedToChartRect = False
-            segFullyIndexable.LabelDetail.FontSpec.Size = 24.0F
-            segFullyIndexable.LabelDetail.FontSpec.Border.IsVisible = False
-            segFullyIndexable.LabelDetail.FontSpec.IsAntiAlias = True
+        If NotBlockedPercent > 0.0009 Then
+            segNotBlocked = myPane.AddPieSlice(NotBlockedPercent, Color.DarkBlue, Color.LightBlue, 45.0F, 0.1, LabelNotBlocked)
+            segNotBlocked.LabelType = PieLabelType.Percent
+            segNotBlocked.LabelDetail.IsClippedToChartRect = False
+            segNotBlocked.LabelDetail.FontSpec.Size = 24.0F
+            segNotBlocked.LabelDetail.FontSpec.Border.IsVisible = False
+            segNotBlocked.LabelDetail.FontSpec.IsAntiAlias = True
         End If
 
-        Dim segAllowed As PieItem
+        Dim segBlocked As PieItem
 
         If BlockedPercent > 0.0009 Then
-            segAllowed = myPane.AddPieSlice(BlockedPercent, Color.Silver, Color.WhiteSmoke, 45.0F, 0.1, LabelAL)
-            segAllowed.LabelType = PieLabelType.Percent
-            segAllowed.LabelDetail.IsClippedToChartRect = False
-            segAllowed.LabelDetail.FontSpec.Size = 24.0F
-            segAllowed.LabelDetail.FontSpec.Border.IsVisible = False
-            segAllowed.LabelDetail.FontSpec.IsAntiAlias = True
+            segBlocked = myPane.AddPieSlice(BlockedPercent, Color.Silver, Color.WhiteSmoke, 45.0F, 0.1, LabelBlocked)
+            segBlocked.LabelType = PieLabelType.Percent
+            segBlocked.LabelDetail.IsClippedToChartRect = False
+            segBlocked.LabelDetail.FontSpec.Size = 24.0F
+            segBlocked.LabelDetail.FontSpec.Border.IsVisible = False
+            segBlocked.LabelDetail.FontSpec.IsAntiAlias = True
         End If
 
         Dim myPieCurveList As CurveList = myPane.CurveList
@@ -365,35 +354,26 @@ Public Class ReportFormMain
         myPane.XAxis.Scale.Max = cntMax
 
         Dim list As New PointPairList()
-        Dim cnt As Double
 
-        cnt = 0
         ' The points are added oldest first to match the label order above.
         Dim x As Double = cntAgeMoreThan3Years
         If x = 0 Then x = 0.1
-        Dim xy As Double = cnt
-        list.Add(x, xy)
+        list.Add(x, 0)
 
-        cnt = 0
         x = cntAge1to3Years
         If x = 0 Then x = 0.1
-        xy = cnt
-        list.Add(x, xy)
+        list.Add(x, 0)
 
-        cnt = 0
         x = cntAge3to12Months
         If x = 0 Then x = 0.1
-        xy = cnt
-        list.Add(x, xy)
+        list.Add(x, 0)
 
-        cnt = 0
         x = cntAgeLessThan90Days
         If x = 0 Then x = 0.1
-        xy = cnt
-        list.Add(x, xy)
+        list.Add(x, 0)
 
         ' Generate a dark blue bar without a legend entry
-        Dim BarPrimary As BarItem = myPane.AddBar("", list, Color.DarkBlue)
+        myPane.AddBar("", list, Color.DarkBlue)
 
         ' Calculate the Axis Scale Ranges
         zgc.AxisChange()
@@ -449,8 +429,7 @@ Public Class ReportFormMain
 
 
         ' Set the date and file name
-        Dim DateValue As Date = Today()
-        strDateString = DateValue.ToString("yyyyMMdd", System.Globalization.CultureInfo.CurrentCulture)
+        strDateString = Today.ToString("yyyyMMdd", System.Globalization.CultureInfo.CurrentCulture)
 
         ' Generate the in-memory output string from the Template
         TemplateToString()
@@ -522,19 +501,18 @@ Public Class ReportFormMain
         Dim EndTag As String
 
         Dim strNewStringPtOne As String
-        Dim strNewStringImage As String
         Dim strNewStringPtTwo As String
-        Dim intIntegerOne As Integer
-        Dim intIntegerTwo As Integer
-        Dim intIntegerThree As Integer
-        Dim intIntegerFour As Integer
+        Dim intStartTagPos As Integer
+        Dim intEndTagPos As Integer
+        Dim intImageStartPos As Integer
+        Dim intMiddleTagPos As Integer
 
         ' GET HEX STRINGS
         ' ---------------
-        Dim imgBase64_1$
-        Dim imgBase64_2$
-        Dim imgBase64_3$
-        Dim imgBase64_4$
+        Dim imgHex_1$
+        Dim imgHex_2$
+        Dim imgHex_3$
+        Dim imgHex_4$
 
         Dim b_1 As Bitmap
         Dim b_2 As Bitmap
@@ -550,86 +528,82 @@ Public Class ReportFormMain
         ' Each chart is captured, encoded as JPEG hex and lowercased before it is spliced into the
         ' template.
         b_1 = CreateScreenshot(chart_Indexable)
-        imgBase64_1$ = ConvertBMPtoHex(b_1)
-        imgBase64_1 = LCase(imgBase64_1)
+        imgHex_1$ = ConvertBMPtoHex(b_1)
+        imgHex_1 = LCase(imgHex_1)
 
         ' The search for the first picture starts at character 50000 of the template, so any
         ' picture whose "blipuid" lies before that point is left unchanged. The four charts fill
         ' the next four picture slots in the order Indexable, Blocked, Age and ByFileType, so the
         ' template's slots must follow that order.
-        intIntegerOne = InStr(50000, ReportString, StartTag)
-        intIntegerTwo = InStr(intIntegerOne, ReportString, EndTag)
-        intIntegerThree = intIntegerTwo + 1
-        intIntegerFour = InStr(intIntegerThree, ReportString, MiddleTag)
+        intStartTagPos = InStr(50000, ReportString, StartTag)
+        intEndTagPos = InStr(intStartTagPos, ReportString, EndTag)
+        intImageStartPos = intEndTagPos + 1
+        intMiddleTagPos = InStr(intImageStartPos, ReportString, MiddleTag)
 
         ' This keeps the text up to and including the "}" after "blipuid". The text after it
         ' resumes at the second character of the next "00}}{". Everything in between, plus the
         ' first "0" of that match, gives way to the chart's hex. For example, "blipuid
         ' 1a2b}FFD8...00}}{" becomes "blipuid 1a2b}" followed by the new hex and then "0}}{".
-        strNewStringPtOne = Microsoft.VisualBasic.Left(ReportString, intIntegerThree - 1)
+        strNewStringPtOne = Microsoft.VisualBasic.Left(ReportString, intImageStartPos - 1)
         Application.DoEvents()
-        strNewStringPtTwo = Microsoft.VisualBasic.Mid(ReportString, intIntegerFour + 1)
+        strNewStringPtTwo = Microsoft.VisualBasic.Mid(ReportString, intMiddleTagPos + 1)
         Application.DoEvents()
 
-        ReportString = ""
-        ReportString = strNewStringPtOne & imgBase64_1 & strNewStringPtTwo
+        ReportString = strNewStringPtOne & imgHex_1 & strNewStringPtTwo
 
 
         b_2 = CreateScreenshot(chart_Blocked)
-        imgBase64_2$ = ConvertBMPtoHex(b_2)
-        imgBase64_2 = LCase(imgBase64_2)
+        imgHex_2$ = ConvertBMPtoHex(b_2)
+        imgHex_2 = LCase(imgHex_2)
 
         ' The search resumes at the previous "}", which lies in the unchanged prefix. The inserted
         ' text holds only the characters 0-9 and a-f, so it can never contain "blipuid". The match
         ' found is therefore the next picture after the one just replaced.
-        intIntegerOne = InStr(intIntegerTwo, ReportString, StartTag)
-        intIntegerTwo = InStr(intIntegerOne, ReportString, EndTag)
-        intIntegerThree = intIntegerTwo + 1
-        intIntegerFour = InStr(intIntegerThree, ReportString, MiddleTag)
+        intStartTagPos = InStr(intEndTagPos, ReportString, StartTag)
+        intEndTagPos = InStr(intStartTagPos, ReportString, EndTag)
+        intImageStartPos = intEndTagPos + 1
+        intMiddleTagPos = InStr(intImageStartPos, ReportString, MiddleTag)
 
-        strNewStringPtOne = Microsoft.VisualBasic.Left(ReportString, intIntegerThree - 1)
+        strNewStringPtOne = Microsoft.VisualBasic.Left(ReportString, intImageStartPos - 1)
         Application.DoEvents()
-        strNewStringPtTwo = Microsoft.VisualBasic.Mid(ReportString, intIntegerFour + 1)
+        strNewStringPtTwo = Microsoft.VisualBasic.Mid(ReportString, intMiddleTagPos + 1)
         Application.DoEvents()
 
-        ReportString = ""
-        ReportString = strNewStringPtOne & imgBase64_2 & strNewStringPtTwo
+        ReportString = strNewStringPtOne & imgHex_2 & strNewStringPtTwo
 
 
         b_3 = CreateScreenshot(chart_Age)
-        imgBase64_3$ = ConvertBMPtoHex(b_3)
-        imgBase64_3 = LCase(imgBase64_3)
+        imgHex_3$ = ConvertBMPtoHex(b_3)
+        imgHex_3 = LCase(imgHex_3)
 
-        intIntegerOne = InStr(intIntegerTwo, ReportString, StartTag)
-        intIntegerTwo = InStr(intIntegerOne, ReportString, EndTag)
-        intIntegerThree = intIntegerTwo + 1
-        intIntegerFour = InStr(intIntegerThree, ReportString, MiddleTag)
+        intStartTagPos = InStr(intEndTagPos, ReportString, StartTag)
+        intEndTagPos = InStr(intStartTagPos, ReportString, EndTag)
+        intImageStartPos = intEndTagPos + 1
+        intMiddleTagPos = InStr(intImageStartPos, ReportString, MiddleTag)
 
-        strNewStringPtOne = Microsoft.VisualBasic.Left(ReportString, intIntegerThree - 1)
+        strNewStringPtOne = Microsoft.VisualBasic.Left(ReportString, intImageStartPos - 1)
         Application.DoEvents()
-        strNewStringPtTwo = Microsoft.VisualBasic.Mid(ReportString, intIntegerFour + 1)
+        strNewStringPtTwo = Microsoft.VisualBasic.Mid(ReportString, intMiddleTagPos + 1)
         Application.DoEvents()
 
-        ReportString = ""
-        ReportString = strNewStringPtOne & imgBase64_3 & strNewStringPtTwo
+        ReportString = strNewStringPtOne & imgHex_3 & strNewStringPtTwo
 
 
         b_4 = CreateScreenshot(chart_ByFileType)
-        imgBase64_4$ = ConvertBMPtoHex(b_4)
-        imgBase64_4 = LCase(imgBase64_4)
+        imgHex_4$ = ConvertBMPtoHex(b_4)
+        imgHex_4 = LCase(imgHex_4)
 
-        intIntegerOne = InStr(intIntegerTwo, ReportString, StartTag)
-        intIntegerTwo = InStr(intIntegerOne, ReportString, EndTag)
-        intIntegerThree = intIntegerTwo + 1
-        intIntegerFour = InStr(intIntegerThree, ReportString, MiddleTag)
+        intStartTagPos = InStr(intEndTagPos, ReportString, StartTag)
+        intEndTagPos = InStr(intStartTagPos, ReportString, EndTag)
+        intImageStartPos = intEndTagPos + 1
+        intMiddleTagPos = InStr(intImageStartPos, ReportString, MiddleTag)
 
-        strNewStringPtOne = Microsoft.VisualBasic.Left(ReportString, intIntegerThree - 1)
+        strNewStringPtOne = Microsoft.VisualBasic.Left(ReportString, intImageStartPos - 1)
         Application.DoEvents()
-        strNewStringPtTwo = Microsoft.VisualBasic.Mid(ReportString, intIntegerFour + 1)
+        strNewStringPtTwo = Microsoft.VisualBasic.Mid(ReportString, intMiddleTagPos + 1)
         Application.DoEvents()
 
-        ReportString = ""
-        ReportString = strNewStringPtOne & imgBase64_4 & strNewStringPtTwo
+        ReportString = strNewStringPtOne & imgHex_4 & strNewStringPtTwo
 
         ' Destroy temp variables
         strNewStringPtOne = ""
@@ -637,16 +611,16 @@ Public Class ReportFormMain
 
         b_1.Dispose()
         b_1 = Nothing
-        imgBase64_1 = ""
+        imgHex_1 = ""
         b_2.Dispose()
         b_2 = Nothing
-        imgBase64_2 = ""
+        imgHex_2 = ""
         b_3.Dispose()
         b_3 = Nothing
-        imgBase64_3 = ""
+        imgHex_3 = ""
         b_4.Dispose()
         b_4 = Nothing
-        imgBase64_4 = ""
+        imgHex_4 = ""
 
     End Function
 
@@ -655,33 +629,26 @@ Public Class ReportFormMain
 
         On Error Resume Next
 
-        Dim MyResponseBinary() As Byte
-        Dim MyByteArray() As Byte
-        Dim MyImageAsString As String
+        Dim MyJpegBytes() As Byte
         Dim ImageMemoryStream As New IO.MemoryStream
-        Dim bmp As Bitmap = myTmpImg
         ' Each chart is written into the report as JPEG data, not as the bitmap's own pixel
         ' format.
-        bmp.Save(ImageMemoryStream, Imaging.ImageFormat.Jpeg)
+        myTmpImg.Save(ImageMemoryStream, Imaging.ImageFormat.Jpeg)
         ' The upper bound is Length - 1, so the array holds exactly Length bytes.
-        ReDim MyResponseBinary(ImageMemoryStream.Length - 1)
+        ReDim MyJpegBytes(ImageMemoryStream.Length - 1)
         ImageMemoryStream.Seek(0, IO.SeekOrigin.Begin)
-        ImageMemoryStream.Read(MyResponseBinary, 0, CInt(ImageMemoryStream.Length))
+        ImageMemoryStream.Read(MyJpegBytes, 0, CInt(ImageMemoryStream.Length))
         ImageMemoryStream.Dispose()
-        MyImageAsString = Convert.ToBase64String(MyResponseBinary)
-        ' Decoding the Base64 text returns exactly the bytes that were encoded, so MyByteArray
-        ' holds the JPEG bytes.
-        MyByteArray = Convert.FromBase64String(MyImageAsString)
 
-        Dim myBytes As String
+        Dim MyImageAsHex As String
         ' Rework the Bytes as Hex values
-        For Each b As Byte In MyByteArray
+        For Each b As Byte In MyJpegBytes
             ' Hex drops leading zeros, so each byte is padded to two digits. A byte of 10 becomes
             ' "0A", and the string is always twice the JPEG's length in bytes.
-            myBytes &= Hex(b).PadLeft(2, "0"c)
+            MyImageAsHex &= Hex(b).PadLeft(2, "0"c)
         Next
 
-        Return myBytes
+        Return MyImageAsHex
 
     End Function
 
