@@ -117,38 +117,32 @@ Partial Public Class DriveSightMain
 	Private Sub txt_AddBlockedFile_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txt_AddBlockedFile.KeyPress
 		' Swallowing the carriage return keeps Enter from reaching the text box after KeyDown has
 		' already handled it.
-		If Asc(eventArgs.KeyChar) = 13 Then
+		If eventArgs.KeyChar = ControlChars.Cr Then
 			eventArgs.Handled = True
 		End If
 	End Sub
 	
 	Shared Function CalcElapsedTime() As String
-		Dim StartTime As Date
-		Dim CurrentTime As TimeSpan
-		StartTime = Now
+		Dim ElapsedTime As TimeSpan
 		' ElapsedTimeStart is set when Analyze starts. This function only reads it.
-		CurrentTime = StartTime.Subtract(ElapsedTimeStart)
+		ElapsedTime = Now.Subtract(ElapsedTimeStart)
 		
 		Dim tmpHours As String
 		Dim tmpMinutes As String
 		Dim tmpSeconds As String
-		Dim tmpElapsedTime As String
 		
 		' TimeSpan.Hours is 0 to 23, so whole days are dropped. For example, 26 hours shows as
 		' "02h". 3725 seconds shows as "01h 02m 05s".
-		tmpHours = CurrentTime.Hours.ToString
+		tmpHours = ElapsedTime.Hours.ToString
 		If Len(tmpHours) < 2 Then tmpHours = "0" & tmpHours
 		
-		tmpMinutes = CurrentTime.Minutes.ToString
+		tmpMinutes = ElapsedTime.Minutes.ToString
 		If Len(tmpMinutes) < 2 Then tmpMinutes = "0" & tmpMinutes
 		
-		tmpSeconds = CurrentTime.Seconds.ToString
+		tmpSeconds = ElapsedTime.Seconds.ToString
 		If Len(tmpSeconds) < 2 Then tmpSeconds = "0" & tmpSeconds
 		
-		tmpElapsedTime = tmpHours & "h " & tmpMinutes & "m " & tmpSeconds & "s"
-		
-		
-		CalcElapsedTime = tmpElapsedTime
+		CalcElapsedTime = tmpHours & "h " & tmpMinutes & "m " & tmpSeconds & "s"
 	End Function
 	
 	Private Sub Timer2_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer2.Tick
@@ -174,8 +168,7 @@ Partial Public Class DriveSightMain
 			If cntScannedSinceLastCheck > cntMAXScannedSinceLastCheck Then
 				cntMAXScannedSinceLastCheck = cntScannedSinceLastCheck
 			End If
-			FileScanRate = CStr(cntScannedSinceLastCheck)
-			FileScanRate = FormatNumber(FileScanRate, 0)
+			FileScanRate = FormatNumber(cntScannedSinceLastCheck, 0)
 			lbl_ScanRateTop.Text = "Analyzing " & strIsDriveOrFolder & " at " & FileScanRate & " files/sec" & "    " & "(Peak Rate:  " & CStr(cntMAXScannedSinceLastCheck) & " files/sec)"
 			
 			
@@ -198,16 +191,14 @@ Partial Public Class DriveSightMain
 		
 		Dim DriveLetterSearch As String
 		Dim i As Integer
-		Dim Results As Integer
 
 		Dim drives() As System.IO.DriveInfo = System.IO.DriveInfo.GetDrives
 		Dim drive As DriveInfo
 
 		' A, B and C are never offered as mapping targets.
 		DriveLetterSearch = "DEFGHIJKLMNOPQRSTUVWXYZ"
-		Results = Len(DriveLetterSearch)
 		
-		For i = 1 To Results
+		For i = 1 To Len(DriveLetterSearch)
 			FoundConflict = False
 			DriveLetter = Mid(DriveLetterSearch, i, 1) & ":"
 			For Each drive In drives

@@ -18,11 +18,7 @@ Partial Public Class DriveSightMain
     ''' </summary>
     Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5.Click
 
-        Dim pathMaximumFileSizeTemp As String
-        'Populate temp var with value from main form level
-        pathMaximumFileSizeTemp = pathMaximumFileSize
-
-        If pathMaximumFileSizeTemp = "" Then
+        If pathMaximumFileSize = "" Then
             ' vbNullString compares equal to "" in VB. ResetTextboxes writes "0" into this box, so
             ' an empty box means no analysis has run yet. A non-empty box means an analysis ran
             ' but recorded no path.
@@ -35,7 +31,7 @@ Partial Public Class DriveSightMain
             End If
             Exit Sub
         Else
-            Process.Start("explorer.exe", pathMaximumFileSizeTemp)
+            Process.Start("explorer.exe", pathMaximumFileSize)
         End If
 
     End Sub
@@ -45,11 +41,7 @@ Partial Public Class DriveSightMain
     ''' </summary>
     Private Sub Label11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label11.Click
 
-        Dim pathMaximumFolderDepthTemp As String
-        'Populate temp var with value from main form level
-        pathMaximumFolderDepthTemp = pathMaximumFolderDepth
-
-        If pathMaximumFolderDepthTemp = "" Then
+        If pathMaximumFolderDepth = "" Then
             If txt_cntTotalFiles.Text = vbNullString Then
                 MsgBox("Information not available until an analysis has been performed." _
                        & vbNewLine & vbNewLine _
@@ -59,7 +51,7 @@ Partial Public Class DriveSightMain
             End If
             Exit Sub
         Else
-            Process.Start("explorer.exe", pathMaximumFolderDepthTemp)
+            Process.Start("explorer.exe", pathMaximumFolderDepth)
         End If
 
     End Sub
@@ -69,11 +61,7 @@ Partial Public Class DriveSightMain
     ''' </summary>
     Private Sub Label12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label12.Click
 
-        Dim pathMaximumFilesPerFolderTemp As String
-        'Populate temp var with value from main form level
-        pathMaximumFilesPerFolderTemp = pathMaximumFilesPerFolder
-
-        If pathMaximumFilesPerFolderTemp = "" Then
+        If pathMaximumFilesPerFolder = "" Then
             If txt_cntTotalFiles.Text = vbNullString Then
                 MsgBox("Information not available until an analysis has been performed." _
                        & vbNewLine & vbNewLine _
@@ -83,7 +71,7 @@ Partial Public Class DriveSightMain
             End If
             Exit Sub
         Else
-            Process.Start("explorer.exe", pathMaximumFilesPerFolderTemp)
+            Process.Start("explorer.exe", pathMaximumFilesPerFolder)
         End If
 
     End Sub
@@ -370,7 +358,7 @@ Partial Public Class DriveSightMain
     End Sub
 
     Private Sub btn_SelectFolder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_SelectFolder.Click
-        Dim intLastSlashPosition As Long
+        Dim intFirstSlashPosition As Long
         Dim chrDirThisDir As String = "\"
         SelectedRootDir = ""
 
@@ -381,11 +369,11 @@ Partial Public Class DriveSightMain
         SelectedRootDir = FolderBrowser.SelectedPath
         ' InStr finds the first backslash, not the last. "C:\" gives 3 against a length of 3, so
         ' it counts as a drive. "C:\Data" gives 3 against 7, so it counts as a folder.
-        intLastSlashPosition = InStr(SelectedRootDir, chrDirThisDir)  'If the the location of the last slash, then it is a drive root (i.e., C:\)
-        Dim intLengthOfDriveLetterAndDirectories As Long = Len(SelectedRootDir)
+        intFirstSlashPosition = InStr(SelectedRootDir, chrDirThisDir)
+        Dim intLengthOfSelectedPath As Long = Len(SelectedRootDir)
         ' A non-empty path enables Analyze and marks the source as a local selection rather than a
         ' mapped drive.
-        If intLengthOfDriveLetterAndDirectories > 0 Then
+        If intLengthOfSelectedPath > 0 Then
             Btn_Analyze.Enabled = True
             IsUsingMappedDrive = False
         Else
@@ -395,7 +383,7 @@ Partial Public Class DriveSightMain
 
         ' The positions are equal only when the single backslash is the final character. Any path
         ' with a deeper separator is treated as a folder.
-        If Not intLastSlashPosition = intLengthOfDriveLetterAndDirectories Then
+        If Not intFirstSlashPosition = intLengthOfSelectedPath Then
             'Must be a folder
             strIsDriveOrFolder = "Folder"
         Else
@@ -419,9 +407,7 @@ Partial Public Class DriveSightMain
     End Sub
 
     Private Sub FillAboutText()
-        Dim strThisVersion As String = System.Windows.Forms.Application.ProductVersion
-        strThisVersion = "DriveSight v " & strThisVersion
-        lbl_Version.Text = strThisVersion
+        lbl_Version.Text = "DriveSight v " & System.Windows.Forms.Application.ProductVersion
         txt_AboutTELDEVIA.Text = "Contoso Consulting, Inc. (CCI) is a corporation with offices in the Washington, D.C. and Seattle, WA metro areas providing custom innovative SharePoint solutions to corporations, military commands and government agencies across the United States." & vbNewLine & vbNewLine _
             & "Founded by senior engineers from Microsoft and Raytheon, our consultants have designed and deployed some of the largest, most complex SharePoint systems currently in operation anywhere in the world." & vbNewLine & vbNewLine _
             & "We take great pride in our ability to rapidly create tailored collaboration solutions that significantly set the standard in terms of functionality, reliability, availability and manageability. Our services and products include:"
@@ -449,8 +435,7 @@ Partial Public Class DriveSightMain
         ' The folder is created here so the browser below always has a target to display.
         If Not IO.Directory.Exists(ReportsDir) Then
             'Create the directory
-            Dim DirInfo As IO.DirectoryInfo
-            DirInfo = IO.Directory.CreateDirectory(ReportsDir)
+            IO.Directory.CreateDirectory(ReportsDir)
         End If
 
         ' Navigating the browser control to a folder path shows that folder's file listing.
@@ -588,12 +573,11 @@ Partial Public Class DriveSightMain
         End If
 
         Dim selIndex As Integer
-        Dim Msg As Integer
 
         selIndex = lst_FullyIndexableFileTypes.SelectedIndex
         ' -1 means nothing is selected in the list.
         If selIndex = -1 Then
-            Msg = MsgBox("Please select a file extension to remove.", MsgBoxStyle.Information, "DriveSight for SharePoint")
+            MsgBox("Please select a file extension to remove.", MsgBoxStyle.Information, "DriveSight for SharePoint")
             Exit Sub
         End If
         lst_FullyIndexableFileTypes.Items.RemoveAt(selIndex)
@@ -620,11 +604,10 @@ Partial Public Class DriveSightMain
         End If
 
         Dim selIndex As Integer
-        Dim Msg As Integer
 
         selIndex = lst_PartiallyIndexableFileTypes.SelectedIndex
         If selIndex = -1 Then
-            Msg = MsgBox("Please select a file extension to remove.", MsgBoxStyle.Information, "DriveSight for SharePoint")
+            MsgBox("Please select a file extension to remove.", MsgBoxStyle.Information, "DriveSight for SharePoint")
             Exit Sub
         End If
         lst_PartiallyIndexableFileTypes.Items.RemoveAt(selIndex)
@@ -650,9 +633,7 @@ Partial Public Class DriveSightMain
 
         ' AddEntryToList uses this command string to pick the target list, so it must match the
         ' name it expects.
-        Dim cmd As String = "AddFullyIndexableFile"
-        Dim strText As String = txt_AddFullyIndexableFile.Text
-        AddEntryToList(cmd, strText)
+        AddEntryToList("AddFullyIndexableFile", txt_AddFullyIndexableFile.Text)
     End Sub
 
     Private Sub btn_AddPartiallyIndexableFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_AddPartiallyIndexableFile.Click
@@ -663,9 +644,7 @@ Partial Public Class DriveSightMain
             Exit Sub
         End If
 
-        Dim cmd As String = "AddPartiallyIndexableFile"
-        Dim strText As String = txt_AddPartiallyIndexableFile.Text
-        AddEntryToList(cmd, strText)
+        AddEntryToList("AddPartiallyIndexableFile", txt_AddPartiallyIndexableFile.Text)
     End Sub
 
     Private Sub txt_AddFullyIndexableFile_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_AddFullyIndexableFile.KeyDown
