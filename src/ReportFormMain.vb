@@ -676,7 +676,7 @@ Public Class ReportFormMain
                 ' In RTF a backslash starts a control word and braces open and close groups, so
                 ' each is escaped with a backslash to appear literally. The 120 character cap is
                 ' applied after escaping, so "C:\Data" counts as the 8 characters of "C:\\Data".
-                MyStr = Replace(Replace(Replace(NetShareReportNameDir, "\", "\\"), "{", "\{"), "}", "\}")
+                MyStr = EscapeRtf(NetShareReportNameDir)
                 Temp = Microsoft.VisualBasic.Left(MyStr, 120)
             End If
         Else
@@ -684,7 +684,7 @@ Public Class ReportFormMain
                 ' Local scans show the machine's host name in parentheses before the path. A
                 ' mapped share path is shown without it.
                 MyStr = "(" & System.Net.Dns.GetHostName() & ")"
-                MyStr &= "  -  " & Replace(Replace(Replace(SelectedRootDir, "\", "\\"), "{", "\{"), "}", "\}")
+                MyStr &= "  -  " & EscapeRtf(SelectedRootDir)
                 Temp = Microsoft.VisualBasic.Left(MyStr, 120)
             End If
         End If
@@ -1036,6 +1036,14 @@ Public Class ReportFormMain
         ' =========================================
 
     End Sub
+
+    ''' <summary>
+    ''' Escapes the characters that RTF reads as syntax, backslash and braces, so the text shows
+    ''' as written.
+    ''' </summary>
+    Private Shared Function EscapeRtf(ByVal text As String) As String
+        Return Replace(Replace(Replace(text, "\", "\\"), "{", "\{"), "}", "\}")
+    End Function
 
     ''' <summary>
     ''' This renders the control at its client size, 320 by 260 for each chart here, into a new
